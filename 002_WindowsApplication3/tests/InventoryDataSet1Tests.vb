@@ -1,9 +1,3 @@
-Imports System.IO
-Imports System.Runtime.Serialization.Formatters.Binary
-Imports System.Xml.Schema
-Imports System.Xml.Serialization
-Imports Xunit
-
 Public Class InventoryDataSet1Tests
 
     Private Shared Function Filled() As InventoryDataSet1
